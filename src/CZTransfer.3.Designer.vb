@@ -1,0 +1,4 @@
+Partial Class CZTransfer
+    Inherits System.Windows.Forms.UserControl
+
+End Class
