@@ -2,13 +2,6 @@ Partial Public Class CYDATO
     Inherits System.Windows.Forms.UserControl
 
     ''' <summary>
-    ''' bassics1 to bassics5 pick the currency and bassimult1 to bassimult5 pick the stake for
-    ''' autoplay. If no currency flag or no stake flag is set, cydatobassa leaves the autoplay
-    ''' button as it was.
-    ''' </summary>
-    Public bassics1, bassics2, bassics3, bassics4, bassics5, _
-    bassimult1, bassimult2, bassimult3, bassimult4, bassimult5 As Boolean
-    ''' <summary>
     ''' Updates the bulk-buy and autoplay buttons from the current balances, then copies the five
     ''' balances to this screen, the bank screen and the civs screen. Call it after any balance
     ''' changes so all three screens agree.
