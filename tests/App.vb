@@ -1,0 +1,69 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+Imports ZaltaZo._5._1._2
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's default instance Form1 lives once per thread, so one thread owns it for all tests:
+''' it shows the window, runs its message loop, and every test body runs there through Run.
+''' </summary>
+Module App
+    Private ui As Form
+
+    ''' <summary>The program's own main window, the one every screen reaches through Form1.</summary>
+    ReadOnly Property Main As Form1
+        Get
+            Return Global.ZaltaZo._5._1._2.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Sub Run(body As Action)
+        SyncLock GetType(App)
+            If ui Is Nothing Then
+                Dim ready As New ManualResetEvent(False)
+                Dim t As New Thread(Sub()
+                                        ui = Global.ZaltaZo._5._1._2.My.MyProject.Forms.Form1
+                                        ui.Show()
+                                        ready.Set()
+                                        Application.Run()
+                                    End Sub)
+                t.SetApartmentState(ApartmentState.STA)
+                t.IsBackground = True
+                t.Start()
+                ready.WaitOne()
+            End If
+        End SyncLock
+        Dim failure As ExceptionDispatchInfo = Nothing
+        ui.Invoke(New MethodInvoker(Sub()
+                                        Try
+                                            body()
+                                        Catch ex As Exception
+                                            failure = ExceptionDispatchInfo.Capture(ex)
+                                        End Try
+                                    End Sub))
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Raises a private handler the way a click or a tick would, for controls PerformClick can't reach.</summary>
+    Sub Raise(target As Object, handler As String)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs the setup wizard once, as a user does, with the S package.</summary>
+    Sub FinishWizard(Optional name As String = "Tester")
+        Dim w = Main.startloading
+        If Not w.aktualisieren Then Return
+        w.Button5.PerformClick()
+        w.TextBox1.Text = name
+        w.Button6.PerformClick()
+        w.Button8.PerformClick()
+        w.Button7.PerformClick()
+        w.Button14.PerformClick()
+        For i = 1 To 100
+            Raise(w, "Timer1_Tick")
+        Next
+        w.Button14.PerformClick()
+    End Sub
+End Module
