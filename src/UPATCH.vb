@@ -91,6 +91,20 @@ Public Class UPATCH
 
     End Sub
 
+    Private Sub Buttonpatch1p2_Click(sender As System.Object, e As System.EventArgs) Handles Buttonpatch1p2.Click
+        uppa1p2 = True
+        Buttonpatch1p2.Enabled = False
+        Buttonpatch1p2.Text = "Gepatcht"
+        Form1.traffic = Form1.traffic - 3000000
+        Form1.LabelTraffic1.Text = Form1.traffic
+        Form1.upatcha.uppa()
+        Form1.laserplasma = Form1.laserplasma - 80
+        Form1.laseplassa()
+        uppa()
+        Form1.bar()
+        ButtonSELECT.Select()
+    End Sub
+
     Private Sub Buttonpatch1p3_Click(sender As System.Object, e As System.EventArgs) Handles Buttonpatch1p3.Click
         uppa1p3 = True
         Buttonpatch1p3.Enabled = False

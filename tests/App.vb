@@ -51,12 +51,15 @@ Module App
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs the setup wizard once, as a user does, with the S package.</summary>
-    Sub FinishWizard(Optional name As String = "Tester")
+    ''' <summary>What the wizard left, read right after it: cz, traffic, the screen it opened and the menu.</summary>
+    Public WizardCz As Integer, WizardTraffic As Double, WizardScreen As Control, WizardMenuOn As Boolean
+
+    ''' <summary>Runs the setup wizard once, as a user does, with the name Alice and the S package.</summary>
+    Sub FinishWizard()
         Dim w = Main.startloading
         If Not w.aktualisieren Then Return
         w.Button5.PerformClick()
-        w.TextBox1.Text = name
+        w.TextBox1.Text = "Alice"
         w.Button6.PerformClick()
         w.Button8.PerformClick()
         w.Button7.PerformClick()
@@ -65,5 +68,15 @@ Module App
             Raise(w, "Timer1_Tick")
         Next
         w.Button14.PerformClick()
+        WizardCz = Main.cz
+        WizardTraffic = Main.traffic
+        WizardScreen = Main.MiddleScreen.Controls(0)
+        WizardMenuOn = Main.ButtonBANK.Enabled And Main.ButtonCZCharger.Enabled And Main.ButtonMODE.Enabled
+    End Sub
+
+    ''' <summary>Finishes the wizard, then opens a screen with its menu button unless it is shown already.</summary>
+    Sub Open(menuButton As Button)
+        FinishWizard()
+        If menuButton.Enabled Then menuButton.PerformClick()
     End Sub
 End Module
