@@ -183,7 +183,7 @@ Partial Public Class CIV
         LabelCS5CIV70.Text = cs570l
 
         ' Each seller tier has two buttons, each with its own threshold: 10000 and 100000 for 30,
-        ' 15000 and 150000 for 50, 20000 and 250000 for 70. These don't follow the multiples used
+        ' 15000 and 150000 for 50, 20000 and 200000 for 70. These don't follow the multiples used
         ' by the other groups.
         If sell30p100000 >= 1 And Form1.cz >= 10000 Then
             ButtonSECIV30100000.Enabled = True
@@ -215,7 +215,7 @@ Partial Public Class CIV
             ButtonSECIV70100000.Enabled = False
         End If
 
-        If sell70p1000000 >= 1 And Form1.cz >= 250000 Then
+        If sell70p1000000 >= 1 And Form1.cz >= 200000 Then
             ButtonSECIV701000000.Enabled = True
         Else
             ButtonSECIV701000000.Enabled = False

@@ -118,7 +118,7 @@ Partial Public Class Form1
 
         If cz >= 50000 Then shopi.ButtonJokerSt1p100.Enabled = True Else shopi.ButtonJokerSt1p100.Enabled = False
         If cz >= 100000 Then shopi.ButtonJokerSt2p100.Enabled = True Else shopi.ButtonJokerSt2p100.Enabled = False
-        If cz >= 250000 Then shopi.ButtonJokerSt3p100.Enabled = True Else shopi.ButtonJokerSt3p100.Enabled = False
+        If cz >= 150000 Then shopi.ButtonJokerSt3p100.Enabled = True Else shopi.ButtonJokerSt3p100.Enabled = False
         If cz >= 200000 Then shopi.ButtonJokerSt4p100.Enabled = True Else shopi.ButtonJokerSt4p100.Enabled = False
         If cz >= 250000 Then shopi.ButtonJokerSt5p100.Enabled = True Else shopi.ButtonJokerSt5p100.Enabled = False
 
