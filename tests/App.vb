@@ -80,3 +80,15 @@ Module App
         If menuButton.Enabled Then menuButton.PerformClick()
     End Sub
 End Module
+
+''' <summary>A Random that hands out the given values in turn, so a roll's outcome is known.</summary>
+Class FixedRandom
+    Inherits Random
+    Private ReadOnly values As Queue(Of Integer)
+    Sub New(ParamArray v As Integer())
+        values = New Queue(Of Integer)(v)
+    End Sub
+    Public Overrides Function [Next](minValue As Integer, maxValue As Integer) As Integer
+        Return values.Dequeue()
+    End Function
+End Class

@@ -1,18 +1,6 @@
 Imports ZaltaZo._5._1._2
 
 Public Class CydatoTests
-    ''' <summary>A Random that hands out the given values in turn, so a spin's symbols are known.</summary>
-    Private Class FixedRandom
-        Inherits Random
-        Private ReadOnly values As Queue(Of Integer)
-        Sub New(ParamArray v As Integer())
-            values = New Queue(Of Integer)(v)
-        End Sub
-        Public Overrides Function [Next](minValue As Integer, maxValue As Integer) As Integer
-            Return values.Dequeue()
-        End Function
-    End Class
-
     ''' <summary>Opens CORE SERO and picks CS1 with the 2x stake.</summary>
     Private Shared Sub PickCs1Times2()
         Open(Main.ButtonCYDATO)
