@@ -79,6 +79,17 @@ Module App
         FinishWizard()
         If menuButton.Enabled Then menuButton.PerformClick()
     End Sub
+    ''' <summary>Clicks each tab, the second first, and checks that only its panel shows and only it is disabled.</summary>
+    Sub AssertTabs(tabs As Button(), panels As Control(), Optional afterClick As Action(Of Integer) = Nothing)
+        For Each i In {1, 0}.Concat(Enumerable.Range(2, tabs.Length - 2))
+            tabs(i).PerformClick()
+            For j = 0 To tabs.Length - 1
+                Assert.Equal(i = j, panels(j).Visible)
+                Assert.Equal(i <> j, tabs(j).Enabled)
+            Next
+            If afterClick IsNot Nothing Then afterClick(i)
+        Next
+    End Sub
 End Module
 
 ''' <summary>A Random that hands out the given values in turn, so a roll's outcome is known.</summary>

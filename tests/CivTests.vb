@@ -19,14 +19,8 @@ Public Class CivTests
                 c.ButtonCIV.PerformClick()
                 Assert.True(c.PanelCIV.Visible And Not c.PanelSCIV.Visible)
                 Dim tabs = {c.ButtonCZMACHTEICIV, c.ButtonCSPORTCIV, c.ButtonGTCIV, c.ButtonJOKERCIV, c.ButtonSELLER}
-                Dim panels = {c.PanelCZMACHTEICIV, c.PanelCSPORTCIV, c.PanelGTCIV, c.PanelJokerCIV, c.PanelSeller}
-                For Each i In {1, 0, 2, 3, 4}
-                    tabs(i).PerformClick()
-                    For j = 0 To 4
-                        Assert.Equal(i = j, panels(j).Visible)
-                        Assert.Equal(i <> j, tabs(j).Enabled)
-                    Next
-                Next
+                Dim panels As Control() = {c.PanelCZMACHTEICIV, c.PanelCSPORTCIV, c.PanelGTCIV, c.PanelJokerCIV, c.PanelSeller}
+                AssertTabs(tabs, panels)
                 Dim csPages = {c.PanelCSCIV1, c.PanelCSCIV2, c.PanelCSCIV3}
                 Dim jPages = {c.PanelJCIV1, c.PanelJCIV2, c.PanelJCIV3}
                 For Each group In {"BCSCIV", "BJCIV"}

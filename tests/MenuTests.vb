@@ -42,15 +42,9 @@ Public Class MenuTests
                 m.ButtonWI.PerformClick()
                 Assert.True(m.PanelWI.Visible)
                 Assert.False(m.PanelCHAT.Visible)
-                Dim pages = {m.PanelWI1, m.PanelWI2, m.PanelWI3, m.PanelWI4, m.PanelWI5, m.PanelWI6}
+                Dim pages As Control() = {m.PanelWI1, m.PanelWI2, m.PanelWI3, m.PanelWI4, m.PanelWI5, m.PanelWI6}
                 Dim buttons = {m.ButtonWI1, m.ButtonWI2, m.ButtonWI3, m.ButtonWI4, m.ButtonWI5, m.ButtonWI6}
-                For Each i In {1, 0, 2, 3, 4, 5}
-                    buttons(i).PerformClick()
-                    For j = 0 To 5
-                        Assert.Equal(i = j, pages(j).Visible)
-                        Assert.Equal(i <> j, buttons(j).Enabled)
-                    Next
-                Next
+                AssertTabs(buttons, pages)
                 m.ButtonWI.PerformClick()
                 Assert.False(m.PanelWI.Visible)
             End Sub)

@@ -7,14 +7,8 @@ Public Class SpieleTests
                 Open(Main.ButtonSPIELE)
                 Dim s = Main.spiel
                 Dim tabs = {s.ButtonPVPM, s.ButtonC923, s.ButtonHog, s.ButtonDH, s.ButtonZX, s.ButtonWC, s.ButtonXF, s.Buttonhum, s.ButtonRA, s.ButtonAnd, s.ButtonGE}
-                Dim panels = {s.PanelPVPM, s.PanelC923, s.Panelhog, s.PanelDH, s.PanelZX, s.PanelWC, s.PanelXF, s.Panelhum, s.PanelRA, s.PanelAnd, s.PanelGE}
-                For Each i In {1, 0, 2, 3, 4, 5, 6, 7, 8, 9, 10}
-                    tabs(i).PerformClick()
-                    For j = 0 To tabs.Length - 1
-                        Assert.Equal(i = j, panels(j).Visible)
-                        Assert.Equal(i <> j, tabs(j).Enabled)
-                    Next
-                Next
+                Dim panels As Control() = {s.PanelPVPM, s.PanelC923, s.Panelhog, s.PanelDH, s.PanelZX, s.PanelWC, s.PanelXF, s.Panelhum, s.PanelRA, s.PanelAnd, s.PanelGE}
+                AssertTabs(tabs, panels)
             End Sub)
     End Sub
 
