@@ -8,6 +8,7 @@ Public Class BbuTests
                 Open(Main.ButtonBBU)
                 Dim u = Main.bbus
                 u.bbur = New FixedRandom(11)
+                Main.traffic = 0
                 For Each offer In offers
                     Dim o = offer.Split(" "c)
                     Raise(u, If(CInt(o(0)) <= 6, "LabelCIVHEAD1_Click", "LabelCIVHEAD2_Click"))
@@ -23,6 +24,7 @@ Public Class BbuTests
                     Assert.False(b.Enabled, "offer " & o(0) & " bought already")
                 Next
                 Assert.Equal("100000", Main.welretrotransfer.LabelEURYP.Text)
+                Assert.Equal(-250.0 * 24, Main.traffic)
             End Sub)
     End Sub
 End Class

@@ -65,6 +65,7 @@ Public Class CydatoTests
         Run(Sub()
                 Open(Main.ButtonCYDATO)
                 Dim c = Main.cydatos
+                Main.traffic = 3500
                 c.Buttonlminfo.PerformClick()
                 Assert.True(c.PanelLMIM.Visible)
                 Dim pages = {c.PanelLMI1, c.PanelLMI2, c.PanelLMI3, c.PanelLMI4, c.PanelLMI5, c.PanelLMI6, c.PanelLMI7}
@@ -81,6 +82,7 @@ Public Class CydatoTests
                 Assert.False(c.ButtonLMIR.Enabled)
                 c.Buttonlminfo.PerformClick()
                 Assert.False(c.PanelLMIM.Visible)
+                Assert.Equal(0.0, Main.traffic)
             End Sub)
     End Sub
 End Class
