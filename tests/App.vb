@@ -51,6 +51,11 @@ Module App
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, EventArgs.Empty})
     End Sub
 
+    ''' <summary>The control of that name on a screen, at any depth.</summary>
+    Function Child(screen As Control, name As String) As Control
+        Return screen.Controls.Find(name, True)(0)
+    End Function
+
     ''' <summary>What the wizard left, read right after it: cz, traffic, the screen it opened and the menu.</summary>
     Public WizardCz As Integer, WizardTraffic As Double, WizardScreen As Control, WizardMenuOn As Boolean
 

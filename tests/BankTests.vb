@@ -1,6 +1,6 @@
 Public Class BankTests
     Private Shared Function Btn(name As String) As Button
-        Return CType(Main.banka.Controls.Find(name, True)(0), Button)
+        Return Child(Main.banka, name)
     End Function
 
     <Fact>
@@ -66,9 +66,9 @@ Public Class BankTests
                     Assert.False(Btn("ButtonCS" & i & "Kaufen1").Enabled)
                     Btn("ButtonCS" & i & "VKaufen10").PerformClick()
                     Assert.Equal(300 * i, Main.cz)
-                    Assert.Equal("101", Main.banka.Controls.Find("LabelBankCS" & i, True)(0).Text)
-                    Assert.Equal("101", Main.civs.Controls.Find("LabelCS" & i & "CIV", True)(0).Text)
-                    Assert.Equal("101", Main.cydatos.Controls.Find("LabellmCS" & i & "T", True)(0).Text)
+                    Assert.Equal("101", Child(Main.banka, "LabelBankCS" & i).Text)
+                    Assert.Equal("101", Child(Main.civs, "LabelCS" & i & "CIV").Text)
+                    Assert.Equal("101", Child(Main.cydatos, "LabellmCS" & i & "T").Text)
                 Next
                 Assert.Equal({101, 101, 101, 101, 101}, {Main.cs1, Main.cs2, Main.cs3, Main.cs4, Main.cs5})
             End Sub)

@@ -12,7 +12,7 @@ Public Class BbuTests
                 For Each offer In offers
                     Dim o = offer.Split(" "c)
                     Raise(u, If(CInt(o(0)) <= 6, "LabelCIVHEAD1_Click", "LabelCIVHEAD2_Click"))
-                    Dim b = CType(u.Controls.Find("ButtonBBUCIV" & o(0), True)(0), Button)
+                    Dim b As Button = Child(u, "ButtonBBUCIV" & o(0))
                     Main.euryp = CInt(o(1)) - 1 : u.eurypbbubassa()
                     Assert.False(b.Enabled, "offer " & o(0) & " below its price")
                     Main.euryp = CInt(o(1)) : u.eurypbbubassa()

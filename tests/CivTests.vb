@@ -4,7 +4,7 @@ Public Class CivTests
         Open(Main.ButtonCIV)
         Dim c = Main.civs
         If c.ButtonCIV.Enabled Then c.ButtonCIV.PerformClick()
-        Dim t = CType(c.Controls.Find(tab, True)(0), Button)
+        Dim t As Button = Child(c, tab)
         If t.Enabled Then t.PerformClick()
         If page IsNot Nothing Then Raise(c, page & "_Click")
     End Sub
@@ -21,8 +21,6 @@ Public Class CivTests
                 Dim tabs = {c.ButtonCZMACHTEICIV, c.ButtonCSPORTCIV, c.ButtonGTCIV, c.ButtonJOKERCIV, c.ButtonSELLER}
                 Dim panels As Control() = {c.PanelCZMACHTEICIV, c.PanelCSPORTCIV, c.PanelGTCIV, c.PanelJokerCIV, c.PanelSeller}
                 AssertTabs(tabs, panels)
-                Dim csPages = {c.PanelCSCIV1, c.PanelCSCIV2, c.PanelCSCIV3}
-                Dim jPages = {c.PanelJCIV1, c.PanelJCIV2, c.PanelJCIV3}
                 For Each group In {"BCSCIV", "BJCIV"}
                     Dim pages = If(group = "BCSCIV", {c.PanelCSCIV1, c.PanelCSCIV2, c.PanelCSCIV3}, {c.PanelJCIV1, c.PanelJCIV2, c.PanelJCIV3})
                     If group = "BCSCIV" Then c.ButtonCSPORTCIV.PerformClick() Else c.ButtonJOKERCIV.PerformClick()
@@ -72,7 +70,7 @@ Public Class CivTests
                 For Each offer In offers
                     Dim o = offer.Split(" "c)
                     Reach(o(5), If(o.Length > 6, o(6), Nothing))
-                    Dim b = CType(c.Controls.Find(o(0), True)(0), Button)
+                    Dim b As Button = Child(c, o(0))
                     Dim price = CInt(o(2))
                     CallByName(c, o(1), CallType.Let, 0) : Main.cz = price : Main.czbassa()
                     Assert.False(b.Enabled, o(0) & " without stock")

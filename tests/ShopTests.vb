@@ -1,6 +1,6 @@
 Public Class ShopTests
     Private Shared Function Btn(name As String) As Button
-        Return CType(Main.shopi.Controls.Find(name, True)(0), Button)
+        Return Child(Main.shopi, name)
     End Function
 
     <Fact>
@@ -43,9 +43,9 @@ Public Class ShopTests
                     Assert.False(Btn("ButtonJokerSt" & i & "p1").Enabled)
                     Btn("ButtonJokerSt" & i & "p10V").PerformClick()
                     Assert.Equal(1500 * i, Main.cz)
-                    Assert.Equal("101", Main.shopi.Controls.Find("LabelSHOPJST" & i, True)(0).Text)
-                    Assert.Equal("101", Main.spiel.Controls.Find("LabelZXPINJ" & i, True)(0).Text)
-                    Assert.Equal("101", Main.civs.Controls.Find("LabelJ" & i & "CIV", True)(0).Text)
+                    Assert.Equal("101", Child(Main.shopi, "LabelSHOPJST" & i).Text)
+                    Assert.Equal("101", Child(Main.spiel, "LabelZXPINJ" & i).Text)
+                    Assert.Equal("101", Child(Main.civs, "LabelJ" & i & "CIV").Text)
                 Next
                 Assert.Equal({101, 101, 101, 101, 101}, {Main.joker1, Main.joker2, Main.joker3, Main.joker4, Main.joker5})
             End Sub)

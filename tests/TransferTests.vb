@@ -14,7 +14,7 @@ Public Class TransferTests
                 Main.eypom = 0 : Main.endd = 0 : Main.eurypom = 0 : Main.quarz = 0
                 For Each conversion In conversions
                     Dim c = conversion.Split(" "c)
-                    Dim b = CType(t.Controls.Find(c(0), True)(0), Button)
+                    Dim b As Button = Child(t, c(0))
                     CallByName(Main, c(1), CallType.Let, CInt(c(2)) - 1) : t.Eypombass()
                     Assert.False(b.Enabled, c(0) & " below its cost")
                     CallByName(Main, c(1), CallType.Let, CInt(c(2))) : t.Eypombass()

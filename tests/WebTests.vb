@@ -39,9 +39,9 @@ Public Class WebTests
                 For Each page In {"MWD MW MWB", "GLEU GRL GRLB", "DPIIN DPI DPIB"}
                     Dim n = page.Split(" "c)
                     Raise(w, "PictureBox" & n(0) & "_Click")
-                    Dim panel = w.Controls.Find("Panel" & n(1), True)(0)
+                    Dim panel = Child(w, "Panel" & n(1))
                     Assert.True(panel.Visible, n(1))
-                    CType(w.Controls.Find("Button" & n(2), True)(0), Button).PerformClick()
+                    CType(Child(w, "Button" & n(2)), Button).PerformClick()
                     Assert.False(panel.Visible, n(1))
                 Next
                 Assert.Equal(-500.0, Main.traffic)
