@@ -233,9 +233,10 @@ Partial Public Class CYDATO
 
     ''' <summary>
     ''' CheckedChanged is raised both when this radio button is checked and when it is cleared, so
-    ''' this handler and its 250 traffic charge run on either change.
+    ''' this handler leaves at once unless the button is now checked.
     ''' </summary>
     Private Sub RadioButtonlmCS1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonlmCS1.CheckedChanged
+        If Not RadioButtonlmCS1.Checked Then Exit Sub
         Form1.traffic = Form1.traffic - 250
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()
@@ -254,6 +255,7 @@ Partial Public Class CYDATO
     End Sub
 
     Private Sub RadioButtonlmCS2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonlmCS2.CheckedChanged
+        If Not RadioButtonlmCS2.Checked Then Exit Sub
         Form1.traffic = Form1.traffic - 250
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()
@@ -271,6 +273,7 @@ Partial Public Class CYDATO
     End Sub
 
     Private Sub RadioButtonlmCS3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonlmCS3.CheckedChanged
+        If Not RadioButtonlmCS3.Checked Then Exit Sub
         Form1.traffic = Form1.traffic - 250
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()
@@ -288,6 +291,7 @@ Partial Public Class CYDATO
     End Sub
 
     Private Sub RadioButtonlmCS4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonlmCS4.CheckedChanged
+        If Not RadioButtonlmCS4.Checked Then Exit Sub
         Form1.traffic = Form1.traffic - 250
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()
@@ -305,6 +309,7 @@ Partial Public Class CYDATO
     End Sub
 
     Private Sub RadioButtonlmCS5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonlmCS5.CheckedChanged
+        If Not RadioButtonlmCS5.Checked Then Exit Sub
         Form1.traffic = Form1.traffic - 250
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()

@@ -22,6 +22,11 @@ Public Class CydatoTests
                 PickCs1Times2()
                 Dim c = Main.cydatos
                 Assert.Equal("GEWINNANZEIGE 2x CS1", c.Labelgewian.Text)
+                ' Each switch of symbol set costs 250 once, not again for the button it clears.
+                Main.traffic = 500
+                c.RadioButtonlmCS2.Checked = True
+                c.RadioButtonlmCS1.Checked = True
+                Assert.Equal(0.0, Main.traffic)
                 Assert.True(c.ButtonLMautoplay.Enabled)
                 ' 12 cells of 1 CZ point, then bonus, scatter and a currency cell that draws CS2.
                 luckymachine21.lmr = New FixedRandom(1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 931, 934, 939)
