@@ -195,6 +195,9 @@ Public Class CZfL
     ''' kept, and the earlier calls just advance the shared generator.
     ''' </summary>
     Private Sub ButtonWetten0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWetten0.Click
+        Form1.traffic = Form1.traffic - 250
+        Form1.LabelTraffic1.Text = Form1.traffic
+        Form1.upatcha.uppa()
         onewin = one.Next(5, 15)
         onewin = one.Next(5, 15)
         onewin = one.Next(5, 15)

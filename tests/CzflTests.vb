@@ -35,6 +35,9 @@ Public Class CzflTests
                 f.ButtonWetten3.PerformClick()
                 Assert.Equal(14, Main.lifes)
                 Assert.Equal("Du hast 14 Life Gewonnen!", f.Label4.Text)
+                Main.traffic = 500 : f.one = New Random
+                f.ButtonWetten0.PerformClick()
+                Assert.Equal(250.0, Main.traffic)
                 Main.lifes = 9 : f.lifebassa()
                 Assert.False(f.ButtonWetten0.Enabled Or f.ButtonWetten9.Enabled)
             End Sub)
