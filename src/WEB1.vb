@@ -141,11 +141,12 @@ Public Class WEB1
         Form1.traffic = Form1.traffic - 6000000
         Form1.LabelTraffic1.Text = Form1.traffic
         Form1.upatcha.uppa()
-        FolderBrowserDialog1.ShowDialog()
-        ' The source path is relative, so it resolves against the process working directory.
-        ' CopyFile without an overwrite argument throws if the chosen folder already holds a file
-        ' of that name.
-        My.Computer.FileSystem.CopyFile("Resources\" & "CoreroClientMegahitaTrackfromSeluxload.zip", System.IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "CoreroClientMegahitaTrackfromSeluxload.zip"))
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            ' The source path is relative, so it resolves against the process working directory.
+            ' CopyFile with the overwrite argument replaces a file of that name already in the
+            ' chosen folder.
+            My.Computer.FileSystem.CopyFile("Resources\" & "CoreroClientMegahitaTrackfromSeluxload.zip", System.IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "CoreroClientMegahitaTrackfromSeluxload.zip"), True)
+        End If
         Form1.bar()
         Form1.ButtonSelect.Select()
     End Sub
