@@ -15,7 +15,7 @@ Public Class ZEIT
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         intervall240 += 1
         Label5.Text = "Konsole läuft seit " & intervall240 & " (Zeiteinheit Intervall 240)"
-        If sekunden = 9849600 Then
+        If intervall240 = 9849600 Then
             Timer2.Enabled = False
         End If
     End Sub
