@@ -94,8 +94,8 @@ Partial Public Class CHARGER
         ' becomes 750.
         My.Forms.Form1.traffic -= 250
         ' The label is set right after the deduction so it shows the new balance before any later
-        ' call reads it. CStr formats the number with the current culture.
-        My.Forms.Form1.LabelTraffic1.Text = CStr(My.Forms.Form1.traffic)
+        ' call reads it. The number is formatted with the current culture.
+        My.Forms.Form1.LabelTraffic1.Text = My.Forms.Form1.traffic
         My.Forms.Form1.upatcha.uppa()
         ' A disabled button raises no Click, so this stops a second 250 charge while the AA page
         ' is active.
